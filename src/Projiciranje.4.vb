@@ -215,7 +215,7 @@ Partial Public Class Projiciranje
 
         'Izracun kota
         Dim a, b, c, a1, b1, c1__ As Double
-        ' These locals hide the field alfa, so the field used by the Kotna projection keeps its
+        ' These locals hide the field alfa, so the field used by the Posevna projection keeps its
         ' value.
         Dim alfa, beta, gama As Double
 
@@ -367,7 +367,7 @@ Partial Public Class Projiciranje
                 b_x = T__.T.X - (S__.X - T__.T.X) * k_
                 b_y = T__.T.Y - (S__.Y - T__.T.Y) * k_
                 b_z = T__.T.Z - (S__.Z - T__.T.Z) * k_
-            Case TipProjekcije.Kotna
+            Case TipProjekcije.Posevna
                 ' The direction is taken from a unit point on -X, shifted in Y and Z by
                 ' k_skrajsave along the angle alfa, then normalised.
                 Dim poldnevnik As New Daljica(New Tocka(0, 0, 0), New Tocka(-1, 0, 0))
@@ -383,7 +383,7 @@ Partial Public Class Projiciranje
                 b_x = k_ * S.X + T__.T.X
                 b_y = k_ * S.Y + T__.T.Y
                 b_z = k_ * S.Z + T__.T.Z
-            Case TipProjekcije.Aksonometrija
+            Case TipProjekcije.Dimetricna
                 ' The four parallel types below share the same formula along the plane normal (A,
                 ' B, C).
                 k_ = (Pi.A * T__.T.X + Pi.B * T__.T.Y + Pi.C * T__.T.Z - Pi.D) / (Pi.A * Pi.A + Pi.B * Pi.B + Pi.C * Pi.C)
@@ -391,19 +391,19 @@ Partial Public Class Projiciranje
                 b_x = k_ * Pi.A + T__.T.X
                 b_y = k_ * Pi.B + T__.T.Y
                 b_z = k_ * Pi.C + T__.T.Z
-            Case TipProjekcije.Ortogonalna
+            Case TipProjekcije.Pravokotna
                 k_ = (Pi.A * T__.T.X + Pi.B * T__.T.Y + Pi.C * T__.T.Z - Pi.D) / (Pi.A * Pi.A + Pi.B * Pi.B + Pi.C * Pi.C)
 
                 b_x = k_ * Pi.A + T__.T.X
                 b_y = k_ * Pi.B + T__.T.Y
                 b_z = k_ * Pi.C + T__.T.Z
-            Case TipProjekcije.KosaVzpostavitev
+            Case TipProjekcije.Trimetricna
                 k_ = (Pi.A * T__.T.X + Pi.B * T__.T.Y + Pi.C * T__.T.Z - Pi.D) / (Pi.A * Pi.A + Pi.B * Pi.B + Pi.C * Pi.C)
 
                 b_x = k_ * Pi.A + T__.T.X
                 b_y = k_ * Pi.B + T__.T.Y
                 b_z = k_ * Pi.C + T__.T.Z
-            Case TipProjekcije.Tlorisna
+            Case TipProjekcije.Izometricna
                 k_ = (Pi.A * T__.T.X + Pi.B * T__.T.Y + Pi.C * T__.T.Z - Pi.D) / (Pi.A * Pi.A + Pi.B * Pi.B + Pi.C * Pi.C)
 
                 b_x = k_ * Pi.A + T__.T.X
