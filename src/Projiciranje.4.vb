@@ -287,6 +287,30 @@ Partial Public Class Projiciranje
         Label_gama.Text = OblikujDouble(gama) & " °"
     End Sub
 
+    Private Sub Risalna_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Risalna.MouseDown
+        If e.Button = MouseButtons.Left Then levi_klik = True
+        If e.Button = MouseButtons.Right Then desni_klik = True
+        p1 = e.Location
+    End Sub
+
+    Private Sub Risalna_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Risalna.MouseMove
+        If Not (levi_klik Or desni_klik) Then Exit Sub
+        If levi_klik Then
+            ' The left button turns K around the origin by 0.01 rad per pixel; R stays.
+            K.T.fi -= (e.X - p1.X) * 0.01
+            K.T.theta -= (e.Y - p1.Y) * 0.01
+        Else
+            ' The right button moves G with the pointer: the pointer's shift, in units, is turned
+            ' back from the view (first Y by -theta_0, then Z by -fi_0) into space.
+            Dim pomik As New Tocka_(0, (e.X - p1.X) / merilo, -(e.Y - p1.Y) / merilo)
+            pomik.ZavrtiTockoOkoliOsi("Y", -theta_0)
+            pomik.ZavrtiTockoOkoliOsi("Z", -fi_0)
+            G.T += pomik
+        End If
+        p1 = e.Location
+        Risalna.Invalidate()
+    End Sub
+
     Private Sub Risalna_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Risalna.MouseUp
         levi_klik = False
         desni_klik = False

@@ -15,6 +15,20 @@ Public Module Pomoc
         Return bmp
     End Function
 
+    ' A short fingerprint of the drawing, to tell whether it changed.
+    Public Function Odtis(f As GaldeNex.Projiciranje) As String
+        Using ms As New IO.MemoryStream()
+            Narisi(f).Save(ms, Imaging.ImageFormat.Png)
+            Return BitConverter.ToString(Security.Cryptography.MD5.Create().ComputeHash(ms.ToArray()))
+        End Using
+    End Function
+
+    ' Raises a mouse event on the drawing, as Windows Forms does for the pointer.
+    Public Sub Miska(f As GaldeNex.Projiciranje, dogodek As String, gumb As MouseButtons, x As Integer, y As Integer, Optional delta As Integer = 0)
+        Dim m = GetType(Control).GetMethod(dogodek, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        m.Invoke(f.Risalna, {New MouseEventArgs(gumb, 1, x, y, delta)})
+    End Sub
+
     Public Function Stej(bmp As Bitmap, barva As Color) As Integer
         Dim n = 0
         For x = 0 To bmp.Width - 1
