@@ -487,7 +487,7 @@ Partial Public Class Projiciranje
         Dim r2 As Double = (K.T.X ^ 2 + K.T.Y ^ 2 + K.T.Z ^ 2)
         d = Math.Sqrt((r2 + f ^ 2 + 2 * f * Math.Sqrt(r2)) / r2)
         Label_kf.Text = "kf = " & OblikujDouble(d)
-        Label_D.Text = "d = " & f
+        Label_D.Text = "f = " & f
         Risalna.Invalidate()
     End Sub
 
