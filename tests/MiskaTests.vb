@@ -1,6 +1,6 @@
 Public Class MiskaTests
     ' Podatki2's lines: K in Cartesian, K in spherical (R, fi, theta), G in Cartesian, G in spherical.
-    Private Function Vrstice(f As GaldeNex.Projiciranje) As String()
+    Private Function Vrstice(f As Projiciranje) As String()
         Return f.Podatki2.Text.Split({vbCrLf}, StringSplitOptions.None)
     End Function
 
