@@ -204,8 +204,11 @@ Partial Public Class Projiciranje
             ' The frame is drawn only into the exported image.
             grafika.DrawRectangle(Pens.Black, 1, 1, Risalna.Width - 2, Risalna.Height - 2)
             grafika.Dispose()
-            ' The file name is the current time to the second.
-            bmp.Save("C:\Users\Uporabnik\Documents\RN_MAT\Izvozi\" & Date.Now.ToString("dd-MM-yy_H-mm-ss") & ".png", System.Drawing.Imaging.ImageFormat.Png)
+            ' The file goes into RN_MAT\Izvozi in the user's Documents, made if missing, and its name
+            ' is the current time to the second.
+            Dim mapa = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "RN_MAT", "Izvozi")
+            IO.Directory.CreateDirectory(mapa)
+            bmp.Save(IO.Path.Combine(mapa, Date.Now.ToString("dd-MM-yy_H-mm-ss") & ".png"), System.Drawing.Imaging.ImageFormat.Png)
             bmp.Dispose()
             ' This pass drew nothing on screen, so the flag is cleared and a repaint is queued to
             ' draw normally.

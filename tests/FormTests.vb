@@ -194,12 +194,14 @@ Public Class FormTests
 
     <Fact>
     Public Sub ExportWritesAFramedPngWithoutTheHighlightThenDrawsTheScreenAgain()
-        Const Ime = "C:\Users\Uporabnik\Documents\RN_MAT\Izvozi\"
+        ' The folder under Documents need not exist beforehand.
+        Dim mapa = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "RN_MAT", "Izvozi")
+        Dim prej = If(IO.Directory.Exists(mapa), IO.Directory.GetFiles(mapa), {})
         Using f = OdpriOkno()
             Dodaj(f, 1)
             f.Button_IZVOZI.PerformClick()
             Narisi(f)
-            Dim datoteke = IO.Directory.GetFiles(".").Where(Function(d) IO.Path.GetFileName(d).StartsWith(Ime)).ToArray()
+            Dim datoteke = IO.Directory.GetFiles(mapa).Except(prej).ToArray()
             Try
                 Assert.Single(datoteke)
                 Using slika As New Bitmap(datoteke(0))
