@@ -16,7 +16,7 @@ Partial Public Class Projiciranje
 
         Dim grafika As Graphics
 
-        Dim bmp As New Bitmap(w, h)
+        Dim bmp As Bitmap = If(Izvozi, New Bitmap(w, h), Nothing)
         If Izvozi Then
             grafika = Graphics.FromImage(bmp)
             grafika.Clear(Color.White)
