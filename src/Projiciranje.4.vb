@@ -166,7 +166,7 @@ Partial Public Class Projiciranje
                 End If
 
                 If Checkbox_ImenaTock.Checked Then
-                    grafika.DrawString(ob.Ime_Tocke, New Font("Arial Narrow", 15), Brushes.DarkOrange, ToInt(ob.T1.Y) + 5, ToInt(ob.T1.Z) + 5)
+                    grafika.DrawString(ob.Ime_Tocke, pisava_tock, Brushes.DarkOrange, ToInt(ob.T1.Y) + 5, ToInt(ob.T1.Z) + 5)
                 End If
             End If
         Next
@@ -182,16 +182,16 @@ Partial Public Class Projiciranje
 
                 If ((izpisane_tocke.IndexOf(Tock) < 0) And (Not Tock.Ime_Tocke = "")) Then
                     'Izpis
-                    grafika.DrawString(Tock.Ime_Tocke, New Font("Arial Narrow", 15), Brushes.DarkOrange, ToInt(Tock.T1.Y) + 5, ToInt(Tock.T1.Z) + 5)
+                    grafika.DrawString(Tock.Ime_Tocke, pisava_tock, Brushes.DarkOrange, ToInt(Tock.T1.Y) + 5, ToInt(Tock.T1.Z) + 5)
                     'Dodajanje v list
                     izpisane_tocke.Add(Tock)
                 End If
             Next
         End If
         'Izpis osi ---------------------------------------------------------------------------------------
-        grafika.DrawString("X", New Font("Arial", 15), Brushes.DarkGreen, OP.X_os.B.T1.Y + 5, OP.X_os.B.T1.Z + 5)
-        grafika.DrawString("Y", New Font("Arial", 15), Brushes.DarkGreen, OP.Y_os.B.T1.Y + 5, OP.Y_os.B.T1.Z + 5)
-        grafika.DrawString("Z", New Font("Arial", 15), Brushes.DarkGreen, OP.Z_os.B.T1.Y + 5, OP.Z_os.B.T1.Z + 5)
+        grafika.DrawString("X", pisava_osi, Brushes.DarkGreen, OP.X_os.B.T1.Y + 5, OP.X_os.B.T1.Z + 5)
+        grafika.DrawString("Y", pisava_osi, Brushes.DarkGreen, OP.Y_os.B.T1.Y + 5, OP.Y_os.B.T1.Z + 5)
+        grafika.DrawString("Z", pisava_osi, Brushes.DarkGreen, OP.Z_os.B.T1.Y + 5, OP.Z_os.B.T1.Z + 5)
 
         'Čas izrisa
         time.Stop()

@@ -114,6 +114,8 @@ Partial Public Class Projiciranje
     ''' </summary>
     Dim time As New Stopwatch 'od odharka programa naprej
     Dim Izvozi As Boolean = False 'pogoj za izvoz podatkov v .txt file
+    Dim pisava_tock As New Font("Arial Narrow", 15) 'pisava imen točk
+    Dim pisava_osi As New Font("Arial", 15) 'pisava oznak osi
     Dim OP As ObjektiProjiciranja 'objekt v katerem je zapisan nahajajo vsi objekti ki jih bomo projecirali
     ''' <summary>
     ''' The ArrayList is untyped, so each item comes back as Object and has to be cast to its own
