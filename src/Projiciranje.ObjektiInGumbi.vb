@@ -371,7 +371,7 @@ Partial Public Class Projiciranje
         Risalna.Invalidate()
     End Sub
 
-    Private Sub NumericUpDown1_alfa(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_alfa.ValueChanged
+    Private Sub NumericUpDown_alfa_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_alfa.ValueChanged
         'Spreminja kabinetni/kavalirski kot
         alfa = DegToRad(NumericUpDown_alfa.Value)
         Risalna.Invalidate()
@@ -546,7 +546,7 @@ Partial Public Class Projiciranje
 #End Region
 
 #Region "VIZUALIZACIJA"
-    Private Sub Form1_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
+    Private Sub Projiciranje_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         'Spreminjanje dimenzij okna
         Risalna.Invalidate()
     End Sub

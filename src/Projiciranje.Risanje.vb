@@ -6,7 +6,7 @@ Partial Public Class Projiciranje
     ''' Paint does the whole pipeline each time: plane, projection, drawing, angle readout. With
     ''' Izvozi set, the same drawing goes into a bitmap instead of the screen.
     ''' </summary>
-    Private Sub PictureBox1_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles Risalna.Paint
+    Private Sub Risalna_Paint(sender As Object, e As System.Windows.Forms.PaintEventArgs) Handles Risalna.Paint
         'Timer - Starat čas
         time.Reset()
         time.Start()
@@ -217,20 +217,20 @@ Partial Public Class Projiciranje
         End If
 
         'Izracun kota
-        Dim a, b, c, a1, b1, c1__ As Double
+        Dim a, b, c, a1, b1, c1 As Double
         ' These locals hide the field alfa, so the field used by the Posevna projection keeps its
         ' value.
         Dim alfa, beta, gama As Double
 
         ' a, b, c are the screen distances from the projected origin to each axis tip; a1, b1,
-        ' c1__ are the distances between tips.
+        ' c1 are the distances between tips.
         a = Math.Sqrt((O.T1.Y - OP.X_os.B.T1.Y) ^ 2 + (O.T1.Z - OP.X_os.B.T1.Z) ^ 2)
         b = Math.Sqrt((O.T1.Y - OP.Y_os.B.T1.Y) ^ 2 + (O.T1.Z - OP.Y_os.B.T1.Z) ^ 2)
         c = Math.Sqrt((O.T1.Y - OP.Z_os.B.T1.Y) ^ 2 + (O.T1.Z - OP.Z_os.B.T1.Z) ^ 2)
 
         a1 = Math.Sqrt((OP.Y_os.B.T1.Y - OP.X_os.B.T1.Y) ^ 2 + (OP.Y_os.B.T1.Z - OP.X_os.B.T1.Z) ^ 2)
         b1 = Math.Sqrt((OP.Z_os.B.T1.Y - OP.X_os.B.T1.Y) ^ 2 + (OP.Z_os.B.T1.Z - OP.X_os.B.T1.Z) ^ 2)
-        c1__ = Math.Sqrt((OP.Z_os.B.T1.Y - OP.Y_os.B.T1.Y) ^ 2 + (OP.Z_os.B.T1.Z - OP.Y_os.B.T1.Z) ^ 2)
+        c1 = Math.Sqrt((OP.Z_os.B.T1.Y - OP.Y_os.B.T1.Y) ^ 2 + (OP.Z_os.B.T1.Z - OP.Y_os.B.T1.Z) ^ 2)
 
         ' These are 2D cross products of the axis images around O, with Z negated for screen
         ' orientation. Their sign tells on which side one axis image lies of another.
@@ -240,7 +240,7 @@ Partial Public Class Projiciranje
 
         ' Law of cosines gives the angle at O between two axis images, in 0..180. A zero-length
         ' axis image divides by zero, and rounding outside -1..1 makes Acos return NaN.
-        alfa = RadToDeg(Math.Acos(((b ^ 2) + (c ^ 2) - (c1__ ^ 2)) / (2 * b * c)))
+        alfa = RadToDeg(Math.Acos(((b ^ 2) + (c ^ 2) - (c1 ^ 2)) / (2 * b * c)))
         beta = RadToDeg(Math.Acos(((a ^ 2) + (b ^ 2) - (a1 ^ 2)) / (2 * a * b)))
         gama = RadToDeg(Math.Acos(((c ^ 2) + (a ^ 2) - (b1 ^ 2)) / (2 * c * a)))
 
