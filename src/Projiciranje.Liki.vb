@@ -211,8 +211,7 @@ Partial Public Class Projiciranje
         ''' </summary>
         Public ReadOnly Property Oglisca() As List(Of Tocka)
             Get
-                Dim l As New List(Of Tocka)
-                Return l
+                Return New List(Of Tocka)
             End Get
         End Property
     End Class
@@ -274,8 +273,7 @@ Partial Public Class Projiciranje
 
         Public ReadOnly Property Oglisca() As List(Of Tocka)
             Get
-                Dim l As New List(Of Tocka)
-                Return l
+                Return New List(Of Tocka)
             End Get
         End Property
 

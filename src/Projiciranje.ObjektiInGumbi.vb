@@ -1,5 +1,3 @@
-Imports GaldeNex.Projiciranje
-
 Partial Public Class Projiciranje
     Inherits System.Windows.Forms.Form
 
@@ -41,8 +39,7 @@ Partial Public Class Projiciranje
         End Property
         Public ReadOnly Property Daljice() As List(Of Daljica)
             Get
-                Dim D As New List(Of Daljica)
-                Return D
+                Return New List(Of Daljica)
             End Get
         End Property
     End Class
@@ -116,12 +113,10 @@ Partial Public Class Projiciranje
         ''' Both operators build a new Tocka_ and leave the operands unchanged.
         ''' </summary>
         Public Shared Operator +(ByVal T1__ As Tocka_, ByVal T2__ As Tocka_) As Tocka_
-            Dim T As Tocka_ = New Tocka_(T1__.X + T2__.X, T1__.Y + T2__.Y, T1__.Z + T2__.Z)
-            Return T
+            Return New Tocka_(T1__.X + T2__.X, T1__.Y + T2__.Y, T1__.Z + T2__.Z)
         End Operator
         Public Shared Operator -(ByVal T1__ As Tocka_, ByVal T2__ As Tocka_) As Tocka_
-            Dim T As Tocka_ = New Tocka_(T1__.X - T2__.X, T1__.Y - T2__.Y, T1__.Z - T2__.Z)
-            Return T
+            Return New Tocka_(T1__.X - T2__.X, T1__.Y - T2__.Y, T1__.Z - T2__.Z)
         End Operator
 
         Public Property X() As Double
@@ -267,8 +262,7 @@ Partial Public Class Projiciranje
         'Preracunanje
         Public ReadOnly Property Oglisca() As List(Of Tocka)
             Get
-                Dim O As New List(Of Tocka)
-                Return O
+                Return New List(Of Tocka)
             End Get
         End Property
         Public ReadOnly Property Daljice() As List(Of Daljica)
@@ -508,32 +502,32 @@ Partial Public Class Projiciranje
             ' That entry still keeps the indices aligned.
             Dim Tip As Type = Obj.GetType()
             If Tip = GetType(Tocka) Then
-                Dim Tc As Tocka = CType(Obj, Tocka)
+                Dim Tc As Tocka = Obj
                 Opis = Opis & "[Točka] " & Tc.Ime_Tocke
                 Opis = Opis & "(" & OblikujDouble(Tc.T.X) & ", " & OblikujDouble(Tc.T.Y) & ", " & OblikujDouble(Tc.T.Z) & ")"
             ElseIf Tip = GetType(Daljica) Then
-                Dim Dlj As Daljica = CType(Obj, Daljica)
+                Dim Dlj As Daljica = Obj
                 Opis = Opis & "[Daljica] " & Dlj.A.Ime_Tocke & Dlj.B.Ime_Tocke
                 Opis = Opis & " A(" & OblikujDouble(Dlj.A.T.X) & ", " & OblikujDouble(Dlj.A.T.Y) & ", " & OblikujDouble(Dlj.A.T.Z) & ")"
                 Opis = Opis & " B(" & OblikujDouble(Dlj.B.T.X) & ", " & OblikujDouble(Dlj.B.T.Y) & ", " & OblikujDouble(Dlj.B.T.Z) & ")"
             ElseIf Tip = GetType(Trikotnik) Then
-                Dim Trk As Trikotnik = CType(Obj, Trikotnik)
+                Dim Trk As Trikotnik = Obj
                 Opis = Opis & "[Trikotnik] " & Trk.TA.Ime_Tocke & Trk.TB.Ime_Tocke & Trk.TC.Ime_Tocke
                 Opis = Opis & " A(" & OblikujDouble(Trk.TA.T.X) & ", " & OblikujDouble(Trk.TA.T.Y) & ", " & OblikujDouble(Trk.TA.T.Z) & ")"
                 Opis = Opis & " B(" & OblikujDouble(Trk.TB.T.X) & ", " & OblikujDouble(Trk.TB.T.Y) & ", " & OblikujDouble(Trk.TB.T.Z) & ")"
                 Opis = Opis & " C(" & OblikujDouble(Trk.TC.T.X) & ", " & OblikujDouble(Trk.TC.T.Y) & ", " & OblikujDouble(Trk.TC.T.Z) & ")"
             ElseIf Tip = GetType(Kvader) Then
-                Dim Kv As Kvader = CType(Obj, Kvader)
+                Dim Kv As Kvader = Obj
                 Opis &= "[Kvader] "
                 Opis = Opis & "a=" & OblikujDouble(Kv.a) & " b=" & OblikujDouble(Kv.b) & " c=" & OblikujDouble(Kv.c)
                 Opis = Opis & " TA(" & OblikujDouble(Kv.TA.T.X) & ", " & OblikujDouble(Kv.TA.T.Y) & ", " & OblikujDouble(Kv.TA.T.Z) & ")"
             ElseIf Tip = GetType(Krog) Then
-                Dim Kr As Krog = CType(Obj, Krog)
+                Dim Kr As Krog = Obj
                 Opis &= "[Krožnica] "
                 Opis = Opis & "R=" & OblikujDouble(Kr.R)
                 Opis = Opis & " p=" & OblikujDouble(Kr.p_) & " q=" & OblikujDouble(Kr.q_) & " r=" & OblikujDouble(Kr.r_)
             ElseIf Tip = GetType(Funkcija) Then
-                Dim Fn As Funkcija = CType(Obj, Funkcija)
+                Dim Fn As Funkcija = Obj
                 Opis = Opis & "[Funkcija] (" & Fn.Tip_Funkcije_.ToString() & ")"
                 Opis = Opis & " m=" & OblikujDouble(Fn.m_) & " n=" & OblikujDouble(Fn.n_)
                 Opis = Opis & " p=" & OblikujDouble(Fn.p_) & " q=" & OblikujDouble(Fn.q_) & " r=" & OblikujDouble(Fn.r_)
