@@ -36,25 +36,15 @@ Partial Public Class Projiciranje
     End Function
 
 
-    ''' <summary>
-    ''' The untyped parameter is Object and is converted to Double when the call runs, so a
-    ''' non-numeric argument throws there. Angles are in radians; use DegToRad for degrees.
-    ''' </summary>
     Public Shared Function Sinus(ByVal k) As Double
         Return Math.Sin(k)
     End Function
     Public Shared Function Kosinus(ByVal k) As Double
         Return Math.Cos(k)
     End Function
-    ''' <summary>
-    ''' Arguments outside -1..1 return NaN rather than throwing.
-    ''' </summary>
     Public Shared Function ArkusSinus(ByVal k) As Double
         Return Math.Asin(k)
     End Function
-    ''' <summary>
-    ''' Arguments outside -1..1 return NaN rather than throwing.
-    ''' </summary>
     Public Shared Function ArkusKosinus(ByVal k) As Double
         Return Math.Acos(k)
     End Function

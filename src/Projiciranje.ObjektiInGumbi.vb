@@ -76,9 +76,6 @@ Partial Public Class Projiciranje
             X_ = x : Y_ = y : Z_ = z
             PreracunajSferne()
         End Sub
-        ''' <summary>
-        ''' Rotations do not commute, so swapping the Z and Y calls gives a different result.
-        ''' </summary>
         Public Sub ZavrtiOkoliZY(ByVal z_kot As Double, ByVal y_kot As Double) 'Najprej Z, nato Y
             ZavrtiTockoOkoliOsi("Z", z_kot)
             ZavrtiTockoOkoliOsi("Y", y_kot)
@@ -109,9 +106,6 @@ Partial Public Class Projiciranje
 
 #End Region
 
-        ''' <summary>
-        ''' Both operators build a new Tocka_ and leave the operands unchanged.
-        ''' </summary>
         Public Shared Operator +(ByVal T1__ As Tocka_, ByVal T2__ As Tocka_) As Tocka_
             Return New Tocka_(T1__.X + T2__.X, T1__.Y + T2__.Y, T1__.Z + T2__.Z)
         End Operator

@@ -67,9 +67,6 @@ Partial Public Class Projiciranje
     'kontruktor objektov razreda tocka za tri doubles spremenljivke in string, ki se pojavi pri izrisu posamezne točke
     Dim O As Tocka = New Tocka(0, 0, 0, "", False)
     Dim T0 As Tocka = New Tocka(0, 0, 0, "", False)
-    ''' <summary>
-    ''' Unlike the other three points, K starts away from the origin, at 30 on every axis.
-    ''' </summary>
     Dim K As Tocka = New Tocka(30, 30, 30, "", False)
     Dim G As Tocka = New Tocka(0, 0, 0, "", False)
 
@@ -77,62 +74,30 @@ Partial Public Class Projiciranje
     Dim f As Double = 100 'oddaljenost ravnine od kamere (za 100 daje najboljše rezultate)
     Dim d As Double = 2 'razdalja med ravninama
     Dim za_ravnino As Boolean = False 'preverjanje ali že obstaja ravnina
-    ''' <summary>
-    ''' The form opens in perspective projection, whatever the two shrink factors below are set to.
-    ''' </summary>
     Dim Tip_Projekcije As TipProjekcije = TipProjekcije.Perspektivna
-    Dim alfa As Double = 0.2 'faktor skrčitve pri kavalirski
-    Dim k_skrajsave As Double = 0.2 'faktor skrčitve pri kabinetni
-    ''' <summary>
-    ''' Being typed Object, the selected item has to be tested for its actual type before any of its
-    ''' members are reached.
-    ''' </summary>
+    Dim alfa As Double = 0.2 'kot pri poševni projekciji
+    Dim k_skrajsave As Double = 0.2 'faktor skrčitve pri poševni projekciji
     Dim OznacenObjekt As Object = Nothing 'oznacen objekt pri rocnem vnosu
-    ''' <summary>
-    ''' Short limits the scale to the range -32768 to 32767.
-    ''' </summary>
     Dim merilo As Short = 2 'vrednost merila z s kotero bomo risali
-    ''' <summary>
-    ''' Both sizes stay 0 until assigned, so anything that centers on them or divides by them must
-    ''' run only after they are set.
-    ''' </summary>
     Dim w As Integer 'sirina delovnega okna 
     Dim h As Integer 'visina delovnega okna
     Dim Pi As Ravnina 'referencna ravnina
     Dim n As Vektor 'normalni vektor ravnine
     Dim S As Tocka_ = New Tocka_(0, 0, 0) 'referencna tocka ravnine, izhodis\sce ravnine
-    ''' <summary>
-    ''' Class-level Dim fields are Private to this form, and both angles and both offsets start at 0
-    ''' until something assigns them.
-    ''' </summary>
     Dim fi_0 As Double 'first rotation angle - azimut 
     Dim theta_0 As Double 'second rotation angle - elevacija
     Dim x_offset As Double '2D offset for painting
     Dim y_offset As Double '2D offset for painting
-    ''' <summary>
-    ''' A Stopwatch made with New is not running, and its Elapsed stays zero until Start is called.
-    ''' </summary>
     Dim time As New Stopwatch 'od odharka programa naprej
-    Dim Izvozi As Boolean = False 'pogoj za izvoz podatkov v .txt file
+    Dim Izvozi As Boolean = False 'pogoj za izvoz slike v .png file
     Dim pisava_tock As New Font("Arial Narrow", 15) 'pisava imen točk
     Dim pisava_osi As New Font("Arial", 15) 'pisava oznak osi
     Dim OP As ObjektiProjiciranja 'objekt v katerem je zapisan nahajajo vsi objekti ki jih bomo projecirali
-    ''' <summary>
-    ''' The ArrayList is untyped, so each item comes back as Object and has to be cast to its own
-    ''' class before its members are used.
-    ''' </summary>
     Dim Objekti As New ArrayList() 'namestamo točke v to tabelo
-    ''' <summary>
-    ''' Both flags start False, so no mouse button counts as pressed when the form opens.
-    ''' </summary>
     Dim levi_klik As Boolean = False 'beleži ali je slučajno kliknjen levi klik
     Dim desni_klik As Boolean = False 'beleži ali je slučajno kliknjen desni klik
     Dim p1 As New Point 'trenutna pozicija miske
 
-    ''' <summary>
-    ''' Every WithEvents control field stays Nothing until InitializeComponent runs, so no code may
-    ''' touch a control before this call returns.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -140,12 +105,7 @@ Partial Public Class Projiciranje
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' The Finally makes the base Form release its handle and child controls even when
-        ' disposing the container throws.
         Try
-            ' When disposing is False the call comes from the finalizer, so the container, a
-            ' managed object, is left alone; it is also Nothing when the designer placed no
-            ' component that needs one.
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
